@@ -22,11 +22,11 @@ Partial Class frmFinishDialog
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmFinishDialog))
         Me.chkDocument = New System.Windows.Forms.CheckBox
         Me.chkProduct = New System.Windows.Forms.CheckBox
-        Me.groupBox1 = New System.Windows.Forms.GroupBox
+        Me.grpDivider = New System.Windows.Forms.GroupBox
         Me.btnClose = New System.Windows.Forms.Button
-        Me.button2 = New System.Windows.Forms.Button
-        Me.button1 = New System.Windows.Forms.Button
-        Me.label2 = New System.Windows.Forms.Label
+        Me.btnBack = New System.Windows.Forms.Button
+        Me.btnNext = New System.Windows.Forms.Button
+        Me.lblClickFinish = New System.Windows.Forms.Label
         Me.lblMessage1 = New System.Windows.Forms.Label
         Me.lblMessage = New System.Windows.Forms.Label
         Me.SuspendLayout()
@@ -51,13 +51,13 @@ Partial Class frmFinishDialog
         Me.chkProduct.Text = "Launch Freeware"
         Me.chkProduct.UseVisualStyleBackColor = True
         '
-        'groupBox1
+        'grpDivider
         '
-        Me.groupBox1.Location = New System.Drawing.Point(-1, 333)
-        Me.groupBox1.Name = "groupBox1"
-        Me.groupBox1.Size = New System.Drawing.Size(517, 10)
-        Me.groupBox1.TabIndex = 15
-        Me.groupBox1.TabStop = False
+        Me.grpDivider.Location = New System.Drawing.Point(-1, 333)
+        Me.grpDivider.Name = "grpDivider"
+        Me.grpDivider.Size = New System.Drawing.Size(517, 10)
+        Me.grpDivider.TabIndex = 15
+        Me.grpDivider.TabStop = False
         '
         'btnClose
         '
@@ -68,35 +68,35 @@ Partial Class frmFinishDialog
         Me.btnClose.Text = "&Finish"
         Me.btnClose.UseVisualStyleBackColor = True
         '
-        'button2
+        'btnBack
         '
-        Me.button2.Enabled = False
-        Me.button2.Location = New System.Drawing.Point(275, 362)
-        Me.button2.Name = "button2"
-        Me.button2.Size = New System.Drawing.Size(96, 23)
-        Me.button2.TabIndex = 13
-        Me.button2.Text = "&Back >"
-        Me.button2.UseVisualStyleBackColor = True
+        Me.btnBack.Enabled = False
+        Me.btnBack.Location = New System.Drawing.Point(275, 362)
+        Me.btnBack.Name = "btnBack"
+        Me.btnBack.Size = New System.Drawing.Size(96, 23)
+        Me.btnBack.TabIndex = 13
+        Me.btnBack.Text = "&Back >"
+        Me.btnBack.UseVisualStyleBackColor = True
         '
-        'button1
+        'btnNext
         '
-        Me.button1.Enabled = False
-        Me.button1.Location = New System.Drawing.Point(377, 362)
-        Me.button1.Name = "button1"
-        Me.button1.Size = New System.Drawing.Size(96, 23)
-        Me.button1.TabIndex = 12
-        Me.button1.Text = "&Next >"
-        Me.button1.UseVisualStyleBackColor = True
+        Me.btnNext.Enabled = False
+        Me.btnNext.Location = New System.Drawing.Point(377, 362)
+        Me.btnNext.Name = "btnNext"
+        Me.btnNext.Size = New System.Drawing.Size(96, 23)
+        Me.btnNext.TabIndex = 12
+        Me.btnNext.Text = "&Next >"
+        Me.btnNext.UseVisualStyleBackColor = True
         '
-        'label2
+        'lblClickFinish
         '
-        Me.label2.AutoSize = True
-        Me.label2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.label2.Location = New System.Drawing.Point(55, 259)
-        Me.label2.Name = "label2"
-        Me.label2.Size = New System.Drawing.Size(149, 14)
-        Me.label2.TabIndex = 11
-        Me.label2.Text = "Click Finish to complete Setup"
+        Me.lblClickFinish.AutoSize = True
+        Me.lblClickFinish.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblClickFinish.Location = New System.Drawing.Point(55, 259)
+        Me.lblClickFinish.Name = "lblClickFinish"
+        Me.lblClickFinish.Size = New System.Drawing.Size(149, 14)
+        Me.lblClickFinish.TabIndex = 11
+        Me.lblClickFinish.Text = "Click Finish to complete Setup"
         '
         'lblMessage1
         '
@@ -125,11 +125,11 @@ Partial Class frmFinishDialog
         Me.ClientSize = New System.Drawing.Size(500, 399)
         Me.Controls.Add(Me.chkDocument)
         Me.Controls.Add(Me.chkProduct)
-        Me.Controls.Add(Me.groupBox1)
+        Me.Controls.Add(Me.grpDivider)
         Me.Controls.Add(Me.btnClose)
-        Me.Controls.Add(Me.button2)
-        Me.Controls.Add(Me.button1)
-        Me.Controls.Add(Me.label2)
+        Me.Controls.Add(Me.btnBack)
+        Me.Controls.Add(Me.btnNext)
+        Me.Controls.Add(Me.lblClickFinish)
         Me.Controls.Add(Me.lblMessage1)
         Me.Controls.Add(Me.lblMessage)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -143,11 +143,11 @@ Partial Class frmFinishDialog
     End Sub
     Private WithEvents chkDocument As System.Windows.Forms.CheckBox
     Private WithEvents chkProduct As System.Windows.Forms.CheckBox
-    Private WithEvents groupBox1 As System.Windows.Forms.GroupBox
+    Private WithEvents grpDivider As System.Windows.Forms.GroupBox
     Private WithEvents btnClose As System.Windows.Forms.Button
-    Private WithEvents button2 As System.Windows.Forms.Button
-    Private WithEvents button1 As System.Windows.Forms.Button
-    Private WithEvents label2 As System.Windows.Forms.Label
+    Private WithEvents btnBack As System.Windows.Forms.Button
+    Private WithEvents btnNext As System.Windows.Forms.Button
+    Private WithEvents lblClickFinish As System.Windows.Forms.Label
     Private WithEvents lblMessage1 As System.Windows.Forms.Label
     Private WithEvents lblMessage As System.Windows.Forms.Label
 End Class
