@@ -21,9 +21,7 @@ Public Class frmFinishDialog
 #Region "Event Procedures"
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Dim pProduct As System.Diagnostics.Process
         Dim sExec As String = ""
-        Dim p As System.Diagnostics.ProcessStartInfo
 
 
         'Launch product
@@ -32,14 +30,12 @@ Public Class frmFinishDialog
             ' "C:\App\" & "tool.exe".
             sExec = sPath & sExe
             If File.Exists(sExec) Then
-                p = New System.Diagnostics.ProcessStartInfo(sExec)
-                pProduct = Process.Start(p)
+                Process.Start(sExec)
             End If
         End If
 
         'handle word document
         Dim wApp As Word.Application
-        Dim wDoc As Word.Document
 
         'launch readme
         If chkDocument.Checked = True Then
@@ -49,8 +45,7 @@ Public Class frmFinishDialog
                 'Create new instance of Word
                 wApp = New Word.Application
                 wApp.Documents.Open(sExec)
-                wDoc = wApp.ActiveDocument
-                wDoc.Activate()
+                wApp.ActiveDocument.Activate()
                 wApp.Visible = True
             End If
         End If
